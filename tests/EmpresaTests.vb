@@ -32,9 +32,20 @@ Public Class EmpresaTests
         Return Llamar("EmpresaDatos", "{}").EnumerateArray().ToDictionary(Function(e) e.GetProperty("idempresa").GetInt32(), Function(e) e.GetProperty("nombre").GetString())
     End Function
 
-    Private Shared Function Buscar(id As Integer) As JsonElement
-        Return Llamar("EmpresaBuscar", "{idempresa: """ & id & """}")(0)
+    Private Shared Function Eliminar(id As Integer) As String
+        Return Mensaje("EmpresaEliminar", "{idempresa: """ & id & """}")
     End Function
+
+    ' Busca la empresa y compara sus seis campos con los que Campos(nombre, telefono) envia.
+    Private Shared Sub AssertCampos(id As Integer, nombre As String, telefono As String)
+        Dim empresa = Llamar("EmpresaBuscar", "{idempresa: """ & id & """}")(0)
+        Assert.Equal(nombre, empresa.GetProperty("nombre").GetString())
+        Assert.Equal(telefono, empresa.GetProperty("telefono").GetString())
+        Assert.Equal("555-0002", empresa.GetProperty("fax").GetString())
+        Assert.Equal("Calle 1", empresa.GetProperty("direccion").GetString())
+        Assert.Equal("info@clinica.com", empresa.GetProperty("correo").GetString())
+        Assert.Equal("Salud", empresa.GetProperty("eslogan").GetString())
+    End Sub
 
     <Fact>
     Public Sub LaPaginaAbreConSuFormularioYSusScripts()
@@ -54,37 +65,29 @@ Public Class EmpresaTests
         Dim datos = Lista()
         Assert.Equal(nombre & " 1", datos(id1))
         Assert.Equal(nombre & " 2", datos(id2))
-        Mensaje("EmpresaEliminar", "{idempresa: """ & id1 & """}")
-        Mensaje("EmpresaEliminar", "{idempresa: """ & id2 & """}")
+        Eliminar(id1)
+        Eliminar(id2)
     End Sub
 
     <Fact>
     Public Sub BuscarRespondeLosCamposGuardados()
         Dim id = Guardar("Clinica Buscar")
-        Dim empresa = Buscar(id)
-        Assert.Equal("Clinica Buscar", empresa.GetProperty("nombre").GetString())
-        Assert.Equal("555-0001", empresa.GetProperty("telefono").GetString())
-        Assert.Equal("555-0002", empresa.GetProperty("fax").GetString())
-        Assert.Equal("Calle 1", empresa.GetProperty("direccion").GetString())
-        Assert.Equal("info@clinica.com", empresa.GetProperty("correo").GetString())
-        Assert.Equal("Salud", empresa.GetProperty("eslogan").GetString())
-        Mensaje("EmpresaEliminar", "{idempresa: """ & id & """}")
+        AssertCampos(id, "Clinica Buscar", "555-0001")
+        Eliminar(id)
     End Sub
 
     <Fact>
     Public Sub ActualizarCambiaLaEmpresa()
         Dim id = Guardar("Clinica Antes")
         Assert.DoesNotContain("ERROR", Mensaje("EmpresaActualizar", "{" & Campos("Clinica Despues", "555-0009") & ", idempresa: """ & id & """}"))
-        Dim empresa = Buscar(id)
-        Assert.Equal("Clinica Despues", empresa.GetProperty("nombre").GetString())
-        Assert.Equal("555-0009", empresa.GetProperty("telefono").GetString())
-        Mensaje("EmpresaEliminar", "{idempresa: """ & id & """}")
+        AssertCampos(id, "Clinica Despues", "555-0009")
+        Eliminar(id)
     End Sub
 
     <Fact>
     Public Sub EliminarLaQuitaDeLaLista()
         Dim id = Guardar("Clinica Eliminar")
-        Assert.DoesNotContain("ERROR", Mensaje("EmpresaEliminar", "{idempresa: """ & id & """}"))
+        Assert.DoesNotContain("ERROR", Eliminar(id))
         Assert.False(Lista().ContainsKey(id))
     End Sub
 
