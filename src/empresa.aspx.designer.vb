@@ -155,7 +155,7 @@ Public Class privado_empresa_aspx
             vbTab & "                $.ajax({" & vbCrLf &
             vbTab & "                    type: ""POST""," & vbCrLf &
             vbTab & "                    url: ""../WSEmpresa.asmx/Empresa""," & vbCrLf &
-            vbTab & "                    data: '{nombre: ""' + nombre + '"", telefono: ""' + telefono + '"", fax: ""' + fax + '"", direccion: ""' + direccion + '"", correo: ""' + correo + '"", eslogan: ""' + eslogan + '""}'," & vbCrLf &
+            vbTab & "                    data: JSON.stringify({nombre: nombre, telefono: telefono, fax: fax, direccion: direccion, correo: correo, eslogan: eslogan})," & vbCrLf &
             vbTab & "                    contentType: ""application/json; charset=utf-8""," & vbCrLf &
             vbTab & "                    dataType: ""json""," & vbCrLf &
             vbTab & "                    success: guardarsi," & vbCrLf &
@@ -195,7 +195,7 @@ Public Class privado_empresa_aspx
             vbTab & "            $.ajax({" & vbCrLf &
             vbTab & "                type: ""POST""," & vbCrLf &
             vbTab & "                url: ""../WSEmpresa.asmx/EmpresaActualizar""," & vbCrLf &
-            vbTab & "                data: '{nombre: ""' + nombre + '"", telefono: ""' + telefono + '"", fax: ""' + fax + '"", direccion: ""' + direccion + '"", correo: ""' + correo + '"", eslogan: ""' + eslogan + '"", idempresa: ""' + idempresa + '""}'," & vbCrLf &
+            vbTab & "                data: JSON.stringify({nombre: nombre, telefono: telefono, fax: fax, direccion: direccion, correo: correo, eslogan: eslogan, idempresa: idempresa})," & vbCrLf &
             vbTab & "                contentType: ""application/json; charset=utf-8""," & vbCrLf &
             vbTab & "                dataType: ""json""," & vbCrLf &
             vbTab & "                success: actualizasi," & vbCrLf &

@@ -1,9 +1,13 @@
 Imports System.Net.Http
 Imports System.Text
 Imports System.Text.Json
+Imports OpenQA.Selenium
+Imports OpenQA.Selenium.Chrome
+Imports OpenQA.Selenium.Support.UI
 Imports Xunit
 
-' Pruebas por HTTP contra el sitio que start.sh sirve (EMPRESA_URL), como lo llaman el navegador y el script de la pagina.
+' Pruebas por HTTP contra el sitio que start.sh sirve (EMPRESA_URL), como lo llaman el navegador y el script de la pagina,
+' y en la pagina misma con chromium sin ventana (paquetes chromium y chromium-driver de Debian).
 Public Class EmpresaTests
     Private Shared ReadOnly Cliente As New HttpClient With {.BaseAddress = New Uri(If(Environment.GetEnvironmentVariable("EMPRESA_URL"), "http://127.0.0.1:8090/"))}
 
@@ -47,6 +51,24 @@ Public Class EmpresaTests
         Assert.Equal("Salud", empresa.GetProperty("eslogan").GetString())
     End Sub
 
+    Private Shared Function AbrirPagina() As ChromeDriver
+        Dim opciones As New ChromeOptions With {.BinaryLocation = "/usr/bin/chromium"}
+        opciones.AddArguments("--headless", "--no-sandbox")
+        Dim navegador As New ChromeDriver(ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver"), opciones)
+        navegador.Navigate().GoToUrl(New Uri(Cliente.BaseAddress, "privado/empresa.aspx"))
+        Return navegador
+    End Function
+
+    ' Espera el aviso de la pagina (Sexy.info o Sexy.error), lo acepta y devuelve su texto.
+    Private Shared Function Aviso(navegador As ChromeDriver) As String
+        Dim espera As New WebDriverWait(navegador, TimeSpan.FromSeconds(10))
+        espera.IgnoreExceptionTypes(GetType(NoAlertPresentException))
+        Dim alerta = espera.Until(Function(d) d.SwitchTo().Alert())
+        Dim texto = alerta.Text
+        alerta.Accept()
+        Return texto
+    End Function
+
     <Fact>
     Public Sub LaPaginaAbreConSuFormularioYSusScripts()
         Dim pagina = Cliente.GetStringAsync("privado/empresa.aspx").Result
@@ -70,6 +92,17 @@ Public Class EmpresaTests
     End Sub
 
     <Fact>
+    Public Sub GuardarEnLaPaginaAceptaComillasYBarras()
+        Dim nombre = "Clinica ""Sol"" \ " & Guid.NewGuid().ToString()
+        Using navegador = AbrirPagina()
+            navegador.FindElement(By.Id("txtnombre")).SendKeys(nombre)
+            navegador.FindElement(By.Id("btnguardar")).Click()
+            Assert.EndsWith("Datos guardados correctamente", Aviso(navegador))
+        End Using
+        Eliminar(Lista().Single(Function(e) e.Value = nombre).Key)
+    End Sub
+
+    <Fact>
     Public Sub BuscarRespondeLosCamposGuardados()
         Dim id = Guardar("Clinica Buscar")
         AssertCampos(id, "Clinica Buscar", "555-0001")
@@ -81,6 +114,23 @@ Public Class EmpresaTests
         Dim id = Guardar("Clinica Antes")
         Assert.DoesNotContain("ERROR", Mensaje("EmpresaActualizar", "{" & Campos("Clinica Despues", "555-0009") & ", idempresa: """ & id & """}"))
         AssertCampos(id, "Clinica Despues", "555-0009")
+        Eliminar(id)
+    End Sub
+
+    <Fact>
+    Public Sub ActualizarEnLaPaginaAceptaComillasYBarras()
+        Dim id = Guardar("Clinica Pagina")
+        Using navegador = AbrirPagina()
+            Dim espera As New WebDriverWait(navegador, TimeSpan.FromSeconds(10))
+            espera.Until(Function(d) d.FindElements(By.CssSelector("#dropbusqueda option[value='" & id & "']")).Count = 1)
+            navegador.FindElement(By.CssSelector("#dropbusqueda option[value='" & id & "']")).Click()
+            navegador.FindElement(By.Id("btnbuscar")).Click()
+            espera.Until(Function(d) d.FindElement(By.Id("btnactualizar")).Displayed)
+            navegador.FindElement(By.Id("txtnombre")).SendKeys(" ""Sol"" \")
+            navegador.FindElement(By.Id("btnactualizar")).Click()
+            Assert.EndsWith("Datos actualizados correctamente", Aviso(navegador))
+        End Using
+        AssertCampos(id, "Clinica Pagina ""Sol"" \", "555-0001")
         Eliminar(id)
     End Sub
 
