@@ -44,7 +44,7 @@ Public Class privado_empresa_aspx
             vbTab & "<link rel=""stylesheet"" href=""../css/sexyalertbox.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
             vbTab & vbCrLf &
             "    <!--[if lt IE 9]>" & vbCrLf &
-            vbTab & "<link rel=""stylesheet"" href=""css/ie.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
+            vbTab & "<link rel=""stylesheet"" href=""../css/ie.css"" type=""text/css"" media=""screen"" />" & vbCrLf &
             vbTab & "<script src=""http://html5shim.googlecode.com/svn/trunk/html5.js""></script>" & vbCrLf &
             vbTab & "<![endif]-->" & vbCrLf &
             vbTab & "<script src=""../js/jquery-1.5.2.min.js"" type=""text/javascript""></script>" & vbCrLf &
