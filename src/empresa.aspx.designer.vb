@@ -373,9 +373,8 @@ Public Class privado_empresa_aspx
     Private Function __BuildControl__control4() As System.Web.UI.HtmlControls.HtmlAnchor
         Dim anchor As New System.Web.UI.HtmlControls.HtmlAnchor()
         anchor.HRef = "empresa.aspx"
-        Dim literal As System.Web.UI.LiteralControl = Me.__BuildControl__control5()
         Dim parser As System.Web.UI.IParserAccessor = anchor
-        parser.AddParsedSubObject(literal)
+        parser.AddParsedSubObject(Me.__BuildControl__control5())
         Me.__PageInspector_SetTraceData(New Object() {anchor, Nothing, 13189, 55, False})
         Return anchor
     End Function
@@ -469,21 +468,12 @@ Public Class privado_empresa_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As privado_empresa_aspx)
         Me.InitializeCulture()
-        Dim header As System.Web.UI.LiteralControl = Me.__BuildControl__control2()
-        Dim userLabel As System.Web.UI.WebControls.Label
-        Dim sidebar As System.Web.UI.LiteralControl
-        Dim anchor As System.Web.UI.HtmlControls.HtmlAnchor
-        Dim body As System.Web.UI.LiteralControl
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
-        parser.AddParsedSubObject(header)
-        userLabel = Me.__BuildControlusuario()
-        parser.AddParsedSubObject(userLabel)
-        sidebar = Me.__BuildControl__control3()
-        parser.AddParsedSubObject(sidebar)
-        anchor = Me.__BuildControl__control4()
-        parser.AddParsedSubObject(anchor)
-        body = Me.__BuildControl__control6()
-        parser.AddParsedSubObject(body)
+        parser.AddParsedSubObject(Me.__BuildControl__control2())
+        parser.AddParsedSubObject(Me.__BuildControlusuario())
+        parser.AddParsedSubObject(Me.__BuildControl__control3())
+        parser.AddParsedSubObject(Me.__BuildControl__control4())
+        parser.AddParsedSubObject(Me.__BuildControl__control6())
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
