@@ -292,14 +292,11 @@ Public Class privado_empresa_aspx
     End Function
 
     Private Shared Function __PageInspector_LoadHelper(ByVal helperName As String) As System.Reflection.MethodInfo
-        Dim method As System.Reflection.MethodInfo
         Dim helperType As System.Type = System.Type.GetType("Microsoft.VisualStudio.Web.PageInspector.Runtime.WebForms.TraceHelpers, Microsoft.VisualStudio.Web.PageInspector.Tracing, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", False, False)
         If helperType IsNot Nothing Then
-            method = helperType.GetMethod(helperName)
-        Else
-            method = Nothing
+            Return helperType.GetMethod(helperName)
         End If
-        Return method
+        Return Nothing
     End Function
 
     Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
